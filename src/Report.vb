@@ -1,0 +1,58 @@
+Imports System
+Imports System.Security.Cryptography
+Public Class Report
+    Private Sub Report_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ' Stops any page load that is still running when the form goes away.
+        WebBrowser1.Stop()
+        WebBrowser1.Hide()
+    End Sub
+
+
+#Region "Login Process"
+    ''' <summary>
+    ''' Shows the loading image and waits in the background before signing in, so the report page
+    ''' has time to load.
+    ''' </summary>
+    Private Sub Report_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        WebBrowser1.Url = New Uri(My.Settings.ReportLink)
+        WebBrowser1.Hide()
+        pbLoad.Visible = True
+        Me.Cursor = Cursors.WaitCursor
+        bgWorker.RunWorkerAsync("DEMO.USER")
+
+    End Sub
+    Private Sub btnLogin_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLogin.Click
+        Try
+            Me.WindowState = FormWindowState.Maximized
+            Me.btnLogin.Hide()
+            Me.WebBrowser1.Show()
+            ' The page must have elements with these ids. Any error in these steps is ignored.
+            CType(WebBrowser1.Document.GetElementById("txtLoginID"), System.Windows.Forms.HtmlElement).InnerText = PELVIRIALogin.objLoginUserProperty.UserName
+            CType(WebBrowser1.Document.GetElementById("txtPassword"), System.Windows.Forms.HtmlElement).InnerText = PELVIRIALogin.txtPassword.Text
+            CType(WebBrowser1.Document.GetElementById("btnLogin"), System.Windows.Forms.HtmlElement).InvokeMember("click")
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
+        ' The wait is a fixed five seconds and does not depend on how far the page has loaded.
+        System.Threading.Thread.Sleep(5000)
+    End Sub
+    ''' <summary>
+    ''' This runs on the UI thread, so it can change controls and the browser document.
+    ''' </summary>
+    Private Sub bgWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorker.RunWorkerCompleted
+        Me.Cursor = Cursors.Default
+        pbLoad.Visible = False
+        btnLogin_Click(sender, e)
+
+    End Sub
+
+
+#End Region
+
+   
+End Class
