@@ -12,7 +12,7 @@ Namespace ServiceDesk
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         '''<remarks/>
-        Public Sub CloseIncidentAsync(ByVal IncidentID As String, ByVal ClosedByUserID As String, ByVal ClosedBy As String, ByVal userState As Object)
+        Public Overloads Sub CloseIncidentAsync(ByVal IncidentID As String, ByVal ClosedByUserID As String, ByVal ClosedBy As String, ByVal userState As Object)
             ' The callback delegate is created on first use and then reused by every later call on
             ' this instance. All pending CloseIncident calls share it and are told apart only by
             ' userState.

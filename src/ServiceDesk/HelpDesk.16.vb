@@ -12,7 +12,7 @@ Namespace ServiceDesk
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         '''<remarks/>
-        Public Sub EditNationAsync(ByVal objNationProperty As NationProperties, ByVal userState As Object)
+        Public Overloads Sub EditNationAsync(ByVal objNationProperty As NationProperties, ByVal userState As Object)
             ' The callback delegate is built on first use and kept in the field. Every later call
             ' reuses it, whatever userState it carries.
             If (Me.EditNationOperationCompleted Is Nothing) Then
@@ -489,7 +489,7 @@ Namespace ServiceDesk
         End Sub
         
         '''<remarks/>
-        Public Sub ActivateDeactivateCallLoggingSupportCategoryAsync(ByVal SupportCategoryID As String, ByVal ActiveValue As String)
+        Public Overloads Sub ActivateDeactivateCallLoggingSupportCategoryAsync(ByVal SupportCategoryID As String, ByVal ActiveValue As String)
             ' The Nothing userState leaves concurrent calls indistinguishable in the completed
             ' handler.
             Me.ActivateDeactivateCallLoggingSupportCategoryAsync(SupportCategoryID, ActiveValue, Nothing)
