@@ -33,7 +33,7 @@ Public Class PELVIRIALogin
         Try
             Dim objHttp As Object, IPAddress As String
             objHttp = CreateObject("MSXML2.ServerXmlHttp")
-            objHttp.Open("GET", "http://icanhazip.com", False)
+            objHttp.Open("GET", My.Settings.IPLookupLink, False)
             objHttp.Send()
             IPAddress = objHttp.responseText
             objHttp = Nothing
