@@ -110,7 +110,7 @@ Friend Module Harness
         loginWindow.txtUserName.Text = userName
         loginWindow.txtPassword.Text = password
         loginWindow.btnOK.PerformClick()
-        Assert.True(PumpUntil(Function() Not loginWindow.pbLoad.Visible), "The login did not finish " & loginWindow.bgWorker.IsBusy & String.Join("|", Shown) & Application.OpenForms.Count)
+        Assert.True(PumpUntil(Function() Not loginWindow.pbLoad.Visible), "The login did not finish")
         Return loginWindow
     End Function
 
