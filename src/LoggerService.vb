@@ -45,7 +45,7 @@ Public Class LoggerService 'class to create all System Logs
     'This sub creates the exception which is used to store the method details where application is throwing error
     Public Shared Sub LogException(ByVal identifier As String, ByVal objException As Exception)
         Dim objStack As StackTrace = New StackTrace(objException, True)
-        Dim totalFrames As Integer = objStack.GetFrames.Length
+        Dim totalFrames As Integer = objStack.FrameCount
         ' The last frame is the outermost method in the trace, not the method that threw the
         ' exception.
         Dim objFrame As StackFrame = objStack.GetFrame(totalFrames - 1)

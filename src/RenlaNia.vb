@@ -375,6 +375,7 @@ Public Class RenlaNia
             objServiceDesk.Dispose()
             objServiceDesk = Nothing
         Catch ex As Exception
+            success = False
             MsgBox(ex.ToString)
         End Try
     End Sub
