@@ -158,14 +158,13 @@ Friend Module Harness
         form.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, args)
     End Sub
 
-    ''' <summary>A value of the program's settings (My.Settings), read-only ones included.</summary>
+    ''' <summary>A value of the program's settings (My.Settings).</summary>
     Friend Property Setting(ByVal name As String) As Object
         Get
             Return Global.RenlaNia.My.MySettings.Default(name)
         End Get
         Set(ByVal value As Object)
-            ' Reading loads the values first.
-            If Setting(name) IsNot value Then Global.RenlaNia.My.MySettings.Default.PropertyValues(name).PropertyValue = value
+            Global.RenlaNia.My.MySettings.Default(name) = value
         End Set
     End Property
 
