@@ -102,8 +102,8 @@ Friend Module Harness
         Return found
     End Function
 
-    ''' <summary>Opens the loginWindow window, the program's main form, logs in and waits until the
-    ''' loginWindow has run its course.</summary>
+    ''' <summary>Opens the login window, the program's main form, logs in and waits until the
+    ''' login has run its course.</summary>
     Friend Function LogIn(ByVal userName As String, ByVal password As String) As Global.RenlaNia.PELVIRIALogin
         Dim loginWindow As Global.RenlaNia.PELVIRIALogin = Forms.PELVIRIALogin
         loginWindow.Show()
