@@ -430,8 +430,8 @@ Public Class RenlaNia
 
 
     Private Sub txtGuestName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGuestName.TextChanged
-        ' Trimming on every keystroke removes a space typed at the end as soon as it is entered.
-        txtGuestName.Text = txtGuestName.Text.Trim
+        ' Leading spaces are removed; the spaces inside a name stay.
+        txtGuestName.Text = txtGuestName.Text.TrimStart
     End Sub
 
   

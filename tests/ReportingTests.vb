@@ -131,7 +131,9 @@ Public Class ReportingTests
                 Assert.Equal("", form.txtNoOfTimesLoginFailed.Text)
                 form.txtNoOfDevicesUsed.Text = "1,2"
                 Assert.Equal("12", form.txtNoOfDevicesUsed.Text)
-                form.txtGuestName.Text = "  Ann Lee  "
+                For Each typed As Char In "  Ann Lee"
+                    form.txtGuestName.AppendText(typed)
+                Next
                 Assert.Equal("Ann Lee", form.txtGuestName.Text)
 
                 form.cmbCourtesyCallMade.SelectedItem = "No"
