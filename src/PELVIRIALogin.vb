@@ -4,6 +4,7 @@ Public Class PELVIRIALogin
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
+        objLoginUserProperty = Nothing
         pbLoad.Visible = True
         Me.Cursor = Cursors.WaitCursor
         bgWorker.RunWorkerAsync("RCOM.NS")

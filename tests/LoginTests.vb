@@ -37,7 +37,7 @@ Public Class LoginTests
     End Sub
 
     <Theory>
-    <InlineData("nobody", "x", "", "LF001 - Login failed: Username nobody does not exist")>
+    <InlineData("nobody", "x", "after wrong password", "LF001 - Login failed: Username nobody does not exist")>
     <InlineData("olddesk", "old123", "", "Username olddesk has been disabled")>
     <InlineData("deskuser", "wrong", "", "The password you have entered for User: deskuser is wrong")>
     <InlineData("deskuser", "desk123", "culture", "The format in your system is:dd/MM/yyyy")>
@@ -52,6 +52,11 @@ Public Class LoginTests
                 If change = "version" Then data.@Version = "V1.0.4"
                 If change = "address" Then data.<AllowedIP>.Remove()
                 data.Save(DataFile)
+                If change = "after wrong password" Then
+                    LogIn("deskuser", "wrong")
+                    Message("is wrong")
+                    Shown.Clear()
+                End If
                 LogIn(userName, password)
                 Message(expected)
                 Assert.Single(Shown)
