@@ -7,11 +7,12 @@ Public Class PELVIRIALogin
         objLoginUserProperty = Nothing
         pbLoad.Visible = True
         Me.Cursor = Cursors.WaitCursor
-        bgWorker.RunWorkerAsync("RCOM.NS")
+        bgWorker.RunWorkerAsync(New String() {txtUserName.Text, txtPassword.Text})
+        EnableDisableLoginBtn()
     End Sub
 
     Private Sub EnableDisableLoginBtn()
-        btnOK.Enabled = (txtUserName.Text <> "") And (txtPassword.Text <> "")
+        btnOK.Enabled = (txtUserName.Text <> "") And (txtPassword.Text <> "") And Not bgWorker.IsBusy
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
@@ -60,7 +61,7 @@ DOLOGIN:
             End If
 
             Dim objHelpDesk As ServiceDesk.HelpDesk = New ServiceDesk.HelpDesk
-            objLoginUserProperty = objHelpDesk.LoadUser(txtUserName.Text, txtPassword.Text)
+            objLoginUserProperty = objHelpDesk.LoadUser(e.Argument(0), e.Argument(1))
 
         Catch ex As Exception
             If ex.ToString().Contains("Could not find a part of the path") Then
@@ -77,10 +78,10 @@ DOLOGIN:
                                 "LF001 - Login failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ElseIf ex.ToString().Contains("UDB011 - User name does not exist") Then
                 LoggerService.LogMessage("LF001 - Login failed", "LF001 - Username does not exist", False)
-                MessageBox.Show("Username " + txtUserName.Text + " does not exist", "LF001 - Login failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Username " + e.Argument(0) + " does not exist", "LF001 - Login failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ElseIf ex.ToString().Contains("UDB011 - This user has been disabled. Please contact Admin") Then
                 LoggerService.LogMessage("LF001 - Login failed", "LF001 - This user has been disabled. Please contact Admin", False)
-                MessageBox.Show("Username " + txtUserName.Text + " has been disabled" + Environment.NewLine _
+                MessageBox.Show("Username " + e.Argument(0) + " has been disabled" + Environment.NewLine _
                                 + "Please contact the Service Desk Admin", "LF001 - Login failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ElseIf ex.ToString().Contains("Unable to connect to the remote server") And _
                    ex.ToString().Contains("the connected party did not properly respond after a period of time") Then
@@ -88,6 +89,10 @@ DOLOGIN:
                 If RetryCount < 2 Then
                     RetryCount = RetryCount + 1
                     GoTo DOLOGIN
+                Else
+                    MessageBox.Show("Time out / Technical Error. Please try again." & Environment.NewLine & _
+                               "If this problem persists, please contact System Admin.", _
+                               "LF001 - Login button click", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             Else
                 LoggerService.LogException("LF001 - Login button click", ex)
@@ -102,6 +107,7 @@ DOLOGIN:
         Try
             pbLoad.Visible = False
             Me.Cursor = Cursors.Default
+            EnableDisableLoginBtn()
             If Not (objLoginUserProperty Is Nothing) Then
                 If objLoginUserProperty.UserID <> "" Then
                     'Set date format as M/d/yyyy

@@ -102,14 +102,16 @@ Friend Module Harness
         Return found
     End Function
 
-    ''' <summary>Opens the login window, the program's main form, logs in and waits until the
-    ''' login has run its course.</summary>
-    Friend Function LogIn(ByVal userName As String, ByVal password As String) As Global.RenlaNia.PELVIRIALogin
+    ''' <summary>Opens the login window, the program's main form, logs in, clicking OK clicks times
+    ''' in a row, and waits until the login has run its course.</summary>
+    Friend Function LogIn(ByVal userName As String, ByVal password As String, Optional ByVal clicks As Integer = 1) As Global.RenlaNia.PELVIRIALogin
         Dim loginWindow As Global.RenlaNia.PELVIRIALogin = Forms.PELVIRIALogin
         loginWindow.Show()
         loginWindow.txtUserName.Text = userName
         loginWindow.txtPassword.Text = password
-        loginWindow.btnOK.PerformClick()
+        For click As Integer = 1 To clicks
+            loginWindow.btnOK.PerformClick()
+        Next
         Assert.True(PumpUntil(Function() Not loginWindow.pbLoad.Visible), "The login did not finish")
         Return loginWindow
     End Function

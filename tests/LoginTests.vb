@@ -27,7 +27,8 @@ Public Class LoginTests
     Public Sub LogInOpensReportingWindowWithUserName()
         OnUiThread(
             Sub()
-                Dim loginWindow As Global.RenlaNia.PELVIRIALogin = LogIn("deskuser", "desk123")
+                ' A second click while the login runs is not taken.
+                Dim loginWindow As Global.RenlaNia.PELVIRIALogin = LogIn("deskuser", "desk123", 2)
                 Assert.True(PumpUntil(Function() Forms.RenlaNia.Visible))
                 Assert.Equal("PELVIRIA Reporting", Forms.RenlaNia.Text)
                 Assert.Equal("deskuser", Forms.RenlaNia.lblUserName.Text)
