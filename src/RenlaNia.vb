@@ -130,7 +130,7 @@ Public Class RenlaNia
     End Sub
     Private Sub Save()
         'If validation is ok - i.,e., mandatory checks and masks are fine
-        If ValidatePELVIRIAInput() = True Then
+        If Not bgWorker.IsBusy AndAlso ValidatePELVIRIAInput() = True Then
             'Show progress Bar
             pbLoad.Visible = True
             'Set cursor to waiting
@@ -196,13 +196,13 @@ Public Class RenlaNia
         ElseIf cmbGuestCalledForAssistance.SelectedIndex < 0 Then
             MessageBox.Show("Assistance not selected", "PELVIRIA Input Validation", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
-        ElseIf cmbLoginFirstAttempt.SelectedIndex < 0 Then
+        ElseIf cmbLoginFirstAttempt.SelectedIndex < 1 Then
             MessageBox.Show("Login First Attempt Rating not selected", "PELVIRIA Input Validation", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
-        ElseIf cmbCyberbuttlerExperience.SelectedIndex < 0 Then
+        ElseIf cmbCyberbuttlerExperience.SelectedIndex < 1 Then
             MessageBox.Show("Cyberbuttler Experience Rating not selected", "PELVIRIA Input Validation", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
-        ElseIf cmbBrowsingExperience.SelectedIndex < 0 Then
+        ElseIf cmbBrowsingExperience.SelectedIndex < 1 Then
             MessageBox.Show("Browsing Experience not selected", "PELVIRIA Input Validation", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         ElseIf txtPlansSelected.Text = "" Then
@@ -376,6 +376,7 @@ Public Class RenlaNia
             objServiceDesk = Nothing
         Catch ex As Exception
             success = False
+            objServiceDesk.Dispose()
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -397,8 +398,9 @@ Public Class RenlaNia
         ValidateDates()
     End Sub
     Private Sub ValidateDates()
-        ' Check-out and card date may not precede check-in, and the card date may not pass today.
-        ' This runs again whenever check-in changes, so both floors follow it.
+        ' Check-out and card date may not precede check-in, and check-in and the card date may not
+        ' pass today. This runs again whenever check-in changes, so both floors follow it.
+        If dtpCheckIn.Value.Date > Now.Date Then dtpCheckIn.Value = Now.Date
         dtpCheckOut.MinDate = CDate(dtpCheckIn.Text)
         dtpDateOfCard.MinDate = CDate(dtpCheckIn.Text)
         dtpDateOfCard.MaxDate = Now.Date

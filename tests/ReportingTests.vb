@@ -30,6 +30,8 @@ Public Class ReportingTests
                 Dim before As Integer = StoredRecords().Count
                 FillReport(form, "Ann Lee", "204")
                 Dim dates() As String = {form.dtpDateOfCard.Text, form.dtpCheckIn.Text, form.dtpCheckOut.Text}
+                ' A second click while the save runs is not taken: one record.
+                form.btnSave.PerformClick()
                 form.btnSave.PerformClick()
                 Assert.Equal("Creating PELVIRIA: PELVIRIA Posted Successfully", Message("Posted"))
                 Dim record As XElement = StoredRecords().Last()
@@ -161,6 +163,10 @@ Public Class ReportingTests
                 Assert.Equal(Now.Date.AddDays(-5), form.dtpCheckOut.MinDate)
                 Assert.Equal(Now.Date.AddDays(-5), form.dtpCheckOut.Value.Date)
                 Assert.Equal(Now.Date.AddDays(-5), form.dtpDateOfCard.MinDate)
+                ' Check-in may not pass today, as the card date may not: a later day is taken back.
+                form.dtpCheckIn.Value = Now.Date.AddDays(1)
+                Assert.Equal(Now.Date, form.dtpCheckIn.Value.Date)
+                Assert.Equal(Now.Date, form.dtpDateOfCard.MinDate)
             End Sub)
     End Sub
 
