@@ -1,8 +1,8 @@
 Imports System
 Imports System.Security.Cryptography
 Public Class Report
-    Private Sub Report_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        ' Stops any page load that is still running when the form goes away.
+    Private Sub Report_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+        ' Stops any page load that is still running when the form is closed.
         WebBrowser1.Stop()
         WebBrowser1.Hide()
     End Sub
@@ -38,13 +38,17 @@ Public Class Report
     End Sub
 
     Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
-        ' The wait is a fixed five seconds and does not depend on how far the page has loaded.
+        ' Waits five seconds; RunWorkerCompleted waits again while the page is still loading.
         System.Threading.Thread.Sleep(5000)
     End Sub
     ''' <summary>
     ''' This runs on the UI thread, so it can change controls and the browser document.
     ''' </summary>
     Private Sub bgWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorker.RunWorkerCompleted
+        If Not IsDisposed AndAlso WebBrowser1.ReadyState = WebBrowserReadyState.Loading Then
+            bgWorker.RunWorkerAsync("DEMO.USER")
+            Exit Sub
+        End If
         Me.Cursor = Cursors.Default
         pbLoad.Visible = False
         btnLogin_Click(sender, e)
