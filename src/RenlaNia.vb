@@ -2,8 +2,8 @@ Public Class RenlaNia
     Inherits System.Windows.Forms.Form
     'Class level variables
     Dim success As Boolean = False
-    Dim objServiceDesk As Global.RenlaNia.ServiceDesk.HelpDesk
-    Dim objPELVIRIA As Global.RenlaNia.ServiceDesk.PELVIRIAReportSummaryProperties
+    Dim objServiceDesk As ServiceDesk.HelpDesk
+    Dim objPELVIRIA As ServiceDesk.PELVIRIAReportSummaryProperties
     'Window messages for key presses
     Private Const WM_KEYDOWN As Integer = &H100
     Private Const WM_SYSKEYDOWN As Integer = &H104
@@ -49,7 +49,7 @@ Public Class RenlaNia
         cmbCourtesyCallMade.Cursor = Cursors.Hand
         cmbCourtesyCallMadeBy.Cursor = Cursors.Hand
     End Sub
-    'Format the Dates in DD-MM-YEAR
+    'Format the Dates as ddMMMMyyyy
     Private Sub FormatDate()
         dtpDateOfCard.Format = DateTimePickerFormat.Custom
         dtpDateOfCard.CustomFormat = "ddMMMMyyyy"
@@ -62,23 +62,23 @@ Public Class RenlaNia
     End Sub
     'Load Nations from table
     Private Sub LoadNation()
-        Dim objHelpdDesk As New Global.RenlaNia.ServiceDesk.HelpDesk
-        Dim objNation() As Global.RenlaNia.ServiceDesk.NationProperties
-        Dim objnation1 As Global.RenlaNia.ServiceDesk.NationProperties
-        objNation = objHelpdDesk.LoadNations(True, True)
-        If objNation IsNot Nothing Then
-            For Each objNation1 In objNation
-                cmbNationality.Items.Add(objNation1.Name)
+        Dim objHelpDesk As New ServiceDesk.HelpDesk
+        Dim objNations() As ServiceDesk.NationProperties
+        Dim objNation As ServiceDesk.NationProperties
+        objNations = objHelpDesk.LoadNations(True, True)
+        If objNations IsNot Nothing Then
+            For Each objNation In objNations
+                cmbNationality.Items.Add(objNation.Name)
             Next
         End If
-        objNation = Nothing
+        objNations = Nothing
         ' India is appended when the service result lacks it, so the list is never empty even if
         ' LoadNations returns Nothing.
         If cmbNationality.Items.Contains("India") = False Then
             cmbNationality.Items.Add("India")
         End If
-        objHelpdDesk.Dispose()
-        objHelpdDesk = Nothing
+        objHelpDesk.Dispose()
+        objHelpDesk = Nothing
 
 
     End Sub
@@ -345,7 +345,7 @@ Public Class RenlaNia
         Try
             ''Make the Key definitions
             If (msg.Msg = WM_KEYDOWN) Or (msg.Msg = WM_SYSKEYDOWN) Then
-                Select Case CType(keydata, Keys)
+                Select Case keydata
                     'Save - CTRL + S
                     Case Keys.Control Or Keys.S
                         Save()
