@@ -1,7 +1,6 @@
 Imports Microsoft.VisualBasic
 Imports System
 Imports System.IO
-Imports System.Xml.Serialization
 
 Public Class LoggerService 'class to create all System Logs
 
@@ -45,10 +44,9 @@ Public Class LoggerService 'class to create all System Logs
     'This sub creates the exception which is used to store the method details where application is throwing error
     Public Shared Sub LogException(ByVal identifier As String, ByVal objException As Exception)
         Dim objStack As StackTrace = New StackTrace(objException, True)
-        Dim totalFrames As Integer = objStack.FrameCount
         ' The last frame is the outermost method in the trace, not the method that threw the
         ' exception.
-        Dim objFrame As StackFrame = objStack.GetFrame(totalFrames - 1)
+        Dim objFrame As StackFrame = objStack.GetFrame(objStack.FrameCount - 1)
         ' Thread abort exceptions are not logged.
         If objException.Message.ToUpper.Contains("THREAD") And objException.Message.ToUpper.Contains("ABORT") Then
             Exit Sub

@@ -40,8 +40,7 @@ Public Class PELVIRIALogin
             IPAddress = objHttp.responseText
             objHttp = Nothing
 
-            Dim objHelpDesk As ServiceDesk.HelpDesk = New ServiceDesk.HelpDesk
-            Return objHelpDesk.CheckIPExists(IPAddress)
+            Return New ServiceDesk.HelpDesk().CheckIPExists(IPAddress)
         Catch ex As Exception
             LoggerService.LogException("LF002 - Error checking IP Address", ex)
             MessageBox.Show("Time out / Technical Error. Please try again." & Environment.NewLine & _
@@ -60,8 +59,7 @@ DOLOGIN:
                 System.IO.Directory.CreateDirectory(My.Settings.LocalSystemFileStorePath)
             End If
 
-            Dim objHelpDesk As ServiceDesk.HelpDesk = New ServiceDesk.HelpDesk
-            objLoginUserProperty = objHelpDesk.LoadUser(e.Argument(0), e.Argument(1))
+            objLoginUserProperty = New ServiceDesk.HelpDesk().LoadUser(e.Argument(0), e.Argument(1))
 
         Catch ex As Exception
             If ex.ToString().Contains("Could not find a part of the path") Then

@@ -1,5 +1,4 @@
 Imports System
-Imports System.Security.Cryptography
 Public Class Report
     Private Sub Report_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         ' Stops any page load that is still running when the form is closed.
@@ -28,9 +27,9 @@ Public Class Report
             Me.btnLogin.Hide()
             Me.WebBrowser1.Show()
             ' The page must have elements with these ids. Any error in these steps is ignored.
-            CType(WebBrowser1.Document.GetElementById("txtLoginID"), System.Windows.Forms.HtmlElement).InnerText = PELVIRIALogin.objLoginUserProperty.UserName
-            CType(WebBrowser1.Document.GetElementById("txtPassword"), System.Windows.Forms.HtmlElement).InnerText = PELVIRIALogin.txtPassword.Text
-            CType(WebBrowser1.Document.GetElementById("btnLogin"), System.Windows.Forms.HtmlElement).InvokeMember("click")
+            WebBrowser1.Document.GetElementById("txtLoginID").InnerText = PELVIRIALogin.objLoginUserProperty.UserName
+            WebBrowser1.Document.GetElementById("txtPassword").InnerText = PELVIRIALogin.txtPassword.Text
+            WebBrowser1.Document.GetElementById("btnLogin").InvokeMember("click")
         Catch ex As Exception
 
         End Try
