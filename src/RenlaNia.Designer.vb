@@ -26,7 +26,7 @@ Partial Class RenlaNia
         Me.PanelMain = New System.Windows.Forms.Panel()
         Me.gbAssistance = New System.Windows.Forms.GroupBox()
         Me.cmbGuestCalledForAssistance = New System.Windows.Forms.ComboBox()
-        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lblGuestCalledForAssistance = New System.Windows.Forms.Label()
         Me.gbComments = New System.Windows.Forms.GroupBox()
         Me.txtGuestComments = New System.Windows.Forms.RichTextBox()
         Me.txtHDEComments = New System.Windows.Forms.RichTextBox()
@@ -127,7 +127,7 @@ Partial Class RenlaNia
         'gbAssistance
         '
         Me.gbAssistance.Controls.Add(Me.cmbGuestCalledForAssistance)
-        Me.gbAssistance.Controls.Add(Me.Label3)
+        Me.gbAssistance.Controls.Add(Me.lblGuestCalledForAssistance)
         Me.gbAssistance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbAssistance.Location = New System.Drawing.Point(13, 213)
         Me.gbAssistance.Name = "gbAssistance"
@@ -146,14 +146,14 @@ Partial Class RenlaNia
         Me.cmbGuestCalledForAssistance.Size = New System.Drawing.Size(102, 21)
         Me.cmbGuestCalledForAssistance.TabIndex = 1
         '
-        'Label3
+        'lblGuestCalledForAssistance
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(6, 25)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(141, 13)
-        Me.Label3.TabIndex = 0
-        Me.Label3.Text = "Guest called for Assistance?"
+        Me.lblGuestCalledForAssistance.AutoSize = True
+        Me.lblGuestCalledForAssistance.Location = New System.Drawing.Point(6, 25)
+        Me.lblGuestCalledForAssistance.Name = "lblGuestCalledForAssistance"
+        Me.lblGuestCalledForAssistance.Size = New System.Drawing.Size(141, 13)
+        Me.lblGuestCalledForAssistance.TabIndex = 0
+        Me.lblGuestCalledForAssistance.Text = "Guest called for Assistance?"
         '
         'gbComments
         '
@@ -910,7 +910,7 @@ Partial Class RenlaNia
     Friend WithEvents txtReasonForLoginFailure As System.Windows.Forms.RichTextBox
     Friend WithEvents gbAssistance As System.Windows.Forms.GroupBox
     Friend WithEvents cmbGuestCalledForAssistance As System.Windows.Forms.ComboBox
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblGuestCalledForAssistance As System.Windows.Forms.Label
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents bgWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents pbLoad As System.Windows.Forms.PictureBox
